@@ -142,15 +142,16 @@ Partial Public Class Form1
             radio_atk_priority1_homun.Checked = True
 
         End If
-        ' Values outside 0 to 3 select no radio, so the designer's default choice remains.
+        ' Button3_Click writes 0, 1, 3 and 4. Any other value selects no radio, so the designer's
+        ' default choice remains.
         Select Case atk_priority2
             Case 0
                 radio_dist_hom.Checked = True
             Case 1
                 radio_dist_owner.Checked = True
-            Case 2
-                radio_lvhigh.Checked = True
             Case 3
+                radio_lvhigh.Checked = True
+            Case 4
                 radio_lvlow.Checked = True
         End Select
 
