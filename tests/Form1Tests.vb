@@ -59,13 +59,27 @@ Public Class Form1Tests
         Next
     End Sub
 
+    ' Runs the program's entry point, as mono does; a timer notes the main window and closes it.
     <Fact>
     Public Sub StartShowsTheWindowWithItsTabsBannerAndIcon()
-        Dim form = Open(Shipped)
-        Assert.True(form.Visible)
-        Assert.Equal(8, Find(Of TabControl)(form, "TabControl1").TabCount)
-        Assert.Equal(New Drawing.Size(468, 110), Find(Of PictureBox)(form, "PictureBox1").Image.Size)
-        Assert.NotNull(form.Icon)
+        File.WriteAllLines("config.ini", Shipped)
+        Dim tabs = 0, banner As Drawing.Size, icon As Drawing.Icon = Nothing
+        Dim watch As New Timer With {.Interval = 100}
+        AddHandler watch.Tick, Sub()
+                                   Dim form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.Visible)
+                                   If form Is Nothing Then Return
+                                   watch.Stop()
+                                   tabs = Find(Of TabControl)(form, "TabControl1").TabCount
+                                   banner = Find(Of PictureBox)(form, "PictureBox1").Image.Size
+                                   icon = form.Icon
+                                   form.Close()
+                               End Sub
+        watch.Start()
+        GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+        watch.Dispose()
+        Assert.Equal(8, tabs)
+        Assert.Equal(New Drawing.Size(468, 110), banner)
+        Assert.NotNull(icon)
     End Sub
 
     <Fact>
