@@ -64,19 +64,19 @@ Public Class Form1Tests
     Public Sub StartShowsTheWindowWithItsTabsBannerAndIcon()
         File.WriteAllLines("config.ini", Shipped)
         Dim tabs = 0, banner As Drawing.Size, icon As Drawing.Icon = Nothing
-        Dim watch As New Timer With {.Interval = 100}
-        AddHandler watch.Tick, Sub()
-                                   Dim form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.Visible)
-                                   If form Is Nothing Then Return
-                                   watch.Stop()
-                                   tabs = Find(Of TabControl)(form, "TabControl1").TabCount
-                                   banner = Find(Of PictureBox)(form, "PictureBox1").Image.Size
-                                   icon = form.Icon
-                                   form.Close()
-                               End Sub
-        watch.Start()
-        GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
-        watch.Dispose()
+        Using watch As New Timer With {.Interval = 100}
+            AddHandler watch.Tick, Sub()
+                                       Dim form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.Visible)
+                                       If form Is Nothing Then Return
+                                       watch.Stop()
+                                       tabs = Find(Of TabControl)(form, "TabControl1").TabCount
+                                       banner = Find(Of PictureBox)(form, "PictureBox1").Image.Size
+                                       icon = form.Icon
+                                       form.Close()
+                                   End Sub
+            watch.Start()
+            GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+        End Using
         Assert.Equal(8, tabs)
         Assert.Equal(New Drawing.Size(468, 110), banner)
         Assert.NotNull(icon)
