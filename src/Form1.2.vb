@@ -47,7 +47,9 @@ Partial Public Class Form1
         ' Button3_Click writes them. Any line added, removed or moved here must be matched there.
         ' If the file holds more than 63 lines, later blocks overwrite earlier ones. Past the end,
         ' ReadLine returns Nothing, which leaves text boxes empty. A blank or non-numeric line
-        ' read with CInt throws InvalidCastException and aborts the load.
+        ' read with CInt throws InvalidCastException and aborts the load, and Using still closes
+        ' the file.
+        Using sr
         Do Until sr.EndOfStream
 
 
@@ -121,7 +123,7 @@ Partial Public Class Form1
         Loop
         ' The controls are only set after the whole file has been read, so the last block read
         ' decides the state of every control.
-        sr.Close()
+        End Using
 
         ' Flags only ever switch a control on. A stored value other than 1 leaves the control in
         ' its designer state rather than clearing it. An empty file skips the loop, so every local
