@@ -38,7 +38,7 @@ Partial Public Class Form1
         Dim app_safety As Integer
         Dim round_type As Integer
         Dim round_direc As Integer
-        Dim homun As Integer
+        Dim homuntalk As Integer
         Dim random_msg As Integer
         Dim auto_friend_load As Integer
         Dim sideatk_lv As Integer
@@ -63,7 +63,7 @@ Partial Public Class Form1
             hom_search_range.Text = sr.ReadLine
             owner_target = CInt(sr.ReadLine)
             h_attack_hp_max.Text = sr.ReadLine
-            h_attack_sp_max.Text = (sr.ReadLine)
+            h_attack_sp_max.Text = sr.ReadLine
             lv_filter = CInt(sr.ReadLine)
             ' Text fields take the line verbatim with no range check. Validation of these values
             ' is left to whatever reads setting.lua.
@@ -110,7 +110,7 @@ Partial Public Class Form1
             degree_inclement.Text = sr.ReadLine
             start_time.Text = sr.ReadLine
             round_speed.Text = sr.ReadLine
-            homun = CInt(sr.ReadLine)
+            homuntalk = CInt(sr.ReadLine)
             random_msg = CInt(sr.ReadLine)
             msg_time.Text = sr.ReadLine
             auto_friend_load = CInt(sr.ReadLine)
@@ -253,7 +253,7 @@ Partial Public Class Form1
             combo_round_direc.Text = "右回り"
         End If
 
-        If homun = 1 Then
+        If homuntalk = 1 Then
             check_homuntalk.Checked = True
         End If
 
@@ -279,7 +279,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Saves the form twice from the same locals: config.ini for reloading and setting.lua for the
     ''' behaviour script. Both files must list the same 63 values. The Lua names do not always match
-    ''' the local names, for example homun becomes HOMUNTALK and maai_SW becomes MAAI_SWITCH.
+    ''' the local names, for example maai_SW becomes MAAI_SWITCH.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
@@ -308,7 +308,7 @@ Partial Public Class Form1
         Dim app_safety As Integer
         Dim round_type As Integer
         Dim round_direc As Integer
-        Dim homun As Integer
+        Dim homuntalk As Integer
         Dim random_msg As Integer
         Dim auto_friend_load As Integer
         Dim sideatk_lv As Integer
@@ -449,9 +449,9 @@ Partial Public Class Form1
         End If
 
         If check_homuntalk.Checked = True Then
-            homun = 1
+            homuntalk = 1
         Else
-            homun = 0
+            homuntalk = 0
         End If
 
         If check_random_msg.Checked = True Then
@@ -535,7 +535,7 @@ Partial Public Class Form1
         sw.WriteLine(degree_inclement.Text)
         sw.WriteLine(start_time.Text)
         sw.WriteLine(round_speed.Text)
-        sw.WriteLine(homun)
+        sw.WriteLine(homuntalk)
         sw.WriteLine(random_msg)
         sw.WriteLine(msg_time.Text)
         sw.WriteLine(auto_friend_load)
@@ -661,7 +661,7 @@ Partial Public Class Form1
         sw2.Write("ROUND_SPEED = ")
         sw2.WriteLine(round_speed.Text)
         sw2.Write("HOMUNTALK = ")
-        sw2.WriteLine(homun)
+        sw2.WriteLine(homuntalk)
         sw2.Write("RANDOM_MSG = ")
         sw2.WriteLine(random_msg)
         sw2.Write("MSG_TIME = ")
